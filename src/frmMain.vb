@@ -5,6 +5,7 @@ Public Class frmMain
 
     Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
+        Randomize()
         btnNewRange.PerformClick()
 
     End Sub

@@ -26,6 +26,9 @@ Public Class FormTests
 
     <Fact>
     Public Sub StartAndGenerateNewRangeShowARange()
+        ' Rnd(-1) puts the generator in one fixed state before each start, as a new run has it; the
+        ' pause before the second start lets the clock that seeds it move on.
+        Rnd(-1)
         Using form As New frmMain
             form.Show()
             Dim first = form.Controls("lblQuestion").Text
@@ -35,6 +38,12 @@ Public Class FormTests
             Assert.True(CDbl(words(5)) <= CDbl(words(7)))
             CType(form.Controls("btnNewRange"), Button).PerformClick()
             Assert.NotEqual(first, form.Controls("lblQuestion").Text)
+            Threading.Thread.Sleep(50)
+            Rnd(-1)
+            Using again As New frmMain
+                again.Show()
+                Assert.NotEqual(first, again.Controls("lblQuestion").Text)
+            End Using
         End Using
     End Sub
 
