@@ -3,7 +3,7 @@ Public Class frmMain
     Private randNum1 As Single
     Private randNum2 As Single
 
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Randomize()
         btnNewRange.PerformClick()
