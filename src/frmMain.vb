@@ -22,14 +22,14 @@ Public Class frmMain
     End Sub
 
     Private Sub btnSubmit_Click(sender As System.Object, e As System.EventArgs) Handles btnSubmit.Click
-        Dim correctAnswer As Double
+        Dim userAnswer As Double
 
         ' This check keeps CDbl from throwing on non-numeric text.
         If IsNumeric(txtAnswer.Text) Then
 
-            correctAnswer = CDbl(txtAnswer.Text)
+            userAnswer = CDbl(txtAnswer.Text)
             ' Both comparisons are strict, so either endpoint counts as incorrect.
-            If correctAnswer > randNum1 And correctAnswer < randNum2 Then
+            If userAnswer > randNum1 And userAnswer < randNum2 Then
                 MessageBox.Show("You are correct!", "You are correct!")
             Else
                 MessageBox.Show("You are incorrect...", "You are incorrect...")
